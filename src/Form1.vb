@@ -107,8 +107,6 @@ Public Class Form1
 
         For Each fName As String In filename
 
-            Dim readText As String = System.IO.File.ReadAllText(fName, System.Text.Encoding.GetEncoding("utf-8"))
-
             Dim text_lines() As String = System.IO.File.ReadAllLines(fName, System.Text.Encoding.GetEncoding("utf-8"))
 
             ' 文字列を1行ずつ処理する
