@@ -52,7 +52,7 @@ Public Class Form1
         ' CSVを読み込みDataGridViewに追加
         Dim assm As System.Reflection.Assembly
         Dim fName As String
-        Dim arrFiles As New ArrayList
+        Dim arrFish As New ArrayList
 
         'アセンブリに関する情報を取得
         assm = System.Reflection.Assembly.GetEntryAssembly()
@@ -76,7 +76,7 @@ Public Class Form1
             'レコードを読み取り、フィールドに分解
             Dim strField As String() = MyReader.ReadFields()
             'ArrayListに追加
-            arrFiles.Add(strField)
+            arrFish.Add(strField)
 
             ' DataGridViewに取得したデータを設定
             DataGridView1.Rows.Add(strField)
@@ -95,7 +95,7 @@ Public Class Form1
         'ファイルをクローズする  
         MyReader.Close()
 
-        lbCount.Text = "/" + arrFiles.Count.ToString()
+        lbCount.Text = "/" + arrFish.Count.ToString()
         lbPoint.Text = "/" + TotalPoint.ToString()
 
     End Sub
@@ -117,12 +117,12 @@ Public Class Form1
                 Dim intFirst As Integer = line.IndexOf("を1手放しました</FONT><BR>")
                 If intFirst <> -1 Then
                     ' 釣れた魚
-                    Dim fName2 As String = line.Substring(22, intFirst - 22)
+                    Dim caughtFish As String = line.Substring(22, intFirst - 22)
                     ' 他に釣れた魚
                     For Each row As DataGridViewRow In DataGridView1.Rows
                         ' Every grid row with this name is marked, and marks stay until reset, so
                         ' dropping more logs only adds deliveries.
-                        If row.Cells(fishName.Index).Value = fName2 Then
+                        If row.Cells(fishName.Index).Value = caughtFish Then
                             ' 取得
                             row.Cells(fishCount.Index).Value = 1
                         End If
